@@ -102,8 +102,7 @@ End Sub
 	End Sub
 
 	Private Sub Form1_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-		Dim retl As Integer
         ' Close is called even if Open never ran, and its result is ignored.
-        retl = ECIO_Close()
+        ECIO_Close()
 	End Sub
 End Class
