@@ -18,7 +18,7 @@ Friend Class Form1
 	Private Declare Function ECIO_Transmit Lib "ECIO_api.dll"   Alias "ECIO_Transmit"(ByRef pDataOut As Byte, ByVal dwLenOut As Integer, ByRef pActualLenOut As Integer, ByRef pDataIn As Byte, ByVal dwExpectedLenIn As Integer, ByRef pActualLenIn As Integer, ByVal dwTimeout As Integer) As Integer
 	Private Declare Function ECIO_GetDeviceCount Lib "ECIO_api.dll"   Alias "ECIO_GetDeviceCount"(ByRef pVID_PID As Byte) As Integer
 	
-	'ECIO.dll Variables
+	'ECIO_api.dll Variables
     Dim sID(20) As Byte
    
 	''' <summary>
